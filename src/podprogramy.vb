@@ -17,6 +17,7 @@ Module podprogramy
         glass.Gaktivuj()
         Form1.ListBox1.Items.Clear()
         Form1.ListBox3.Items.Clear()
+        Form1.ListBox2.Items.Clear()
         Dim sestava As String
         Dim existuje As Boolean
         sestava = dcesta & "\oxidy.kme"
@@ -164,6 +165,17 @@ Module podprogramy
     Public Sub aktual()
         Dim a As String
         a = InputBox(tx(jaz, 149))
+    End Sub
+    Public Sub texty()
+        Dim n As Integer
+        FileOpen(5, cesta & "\texty.kme", OpenMode.Input)
+        Do Until EOF(5)
+            Input(5, n)
+            Input(5, tx(0, n))
+            Input(5, tx(1, n))
+            Input(5, tx(2, n))
+        Loop
+        FileClose(5)
     End Sub
     Public Sub texty2()
         Form1.Text = tx(jaz, 69)

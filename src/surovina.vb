@@ -1,0 +1,3 @@
+Public Class surovina
+
+End Class

@@ -1,0 +1,3 @@
+Public Class vlastnosti
+
+End Class
