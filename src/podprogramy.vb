@@ -295,7 +295,7 @@ Module podprogramy
         i = Len(dcesta)
         Do While i >= 1
             retez = Mid(dcesta, i, 1)
-            If retez = "\" Then
+            If retez = "\" Or retez = "/" Then
                 dcesta = Mid(dcesta, 1, i - 1)
                 Exit Do
             End If

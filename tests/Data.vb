@@ -38,10 +38,11 @@ Module Data
         Return s
     End Function
 
-    ' A data folder with the oxides, the raw materials and two glasses; cesta and dcesta point
-    ' at it and start() has read it.
+    ' A data folder with the texts, the oxides, the raw materials and two glasses; cesta and
+    ' dcesta point at it and texty() and start() have read it.
     Public Function pripravit() As String
         Dim d = slozka()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "texty.kme"), Path.Combine(d, "texty.kme"))
         File.WriteAllText(Path.Combine(d, "oxidy.kme"), radky("", 10, oxidy).Substring(1))
         Dim s = ""
         For i = 0 To suroviny.GetLength(0) - 1
@@ -53,7 +54,18 @@ Module Data
             radky("""olovnate"",""kristal""", 30, "kremen", "60", "klejt", "30"))
         cesta = d
         dcesta = d
+        texty()
         start()
         Return d
+    End Function
+
+    ' Form1 shown, as the buttons only click on a visible form.
+    Public Function hlavni() As KMEN_4._03.Form1
+        forms.Form1.Show()
+        Return forms.Form1
+    End Function
+
+    Public Function cislo(ByVal text As Object) As Double
+        Return Val(dot(text))
     End Function
 End Module
