@@ -125,11 +125,13 @@ Public Class Form1
     End Sub
 
     Private Sub M21ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles M21ToolStripMenuItem.Click
+        surovina.nacti(0)
         surovina.ShowDialog()
     End Sub
 
     Private Sub M22ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles M22ToolStripMenuItem.Click
         If ListBox1.SelectedIndex < 0 Then Exit Sub
+        surovina.nacti(ListBox1.SelectedIndex + 1)
         surovina.ShowDialog()
     End Sub
 
