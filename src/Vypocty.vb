@@ -28,6 +28,8 @@ Module vypocty
         If kg < 1 Then Exit Sub
 
         vlastnosti.TextBox1.Text = glass.nazev
+        SiO2_1 = 0 : ZnO_3 = 0 : MgO_5 = 0 : BaO_6 = 0 : CaO_4 = 0 : B2O3_9 = 0 : PbO_2 = 0 : Na2O_8 = 0 : K2O_7 = 0 : Al2O3_10 = 0
+        SiO2_1m = 0 : ZnO_3m = 0 : MgO_5m = 0 : BaO_6m = 0 : CaO_4m = 0 : B2O3_9m = 0 : PbO_2m = 0 : Na2O_8m = 0 : K2O_7m = 0 : Al2O3_10m = 0
         ' If a formula occurs more than once in slozeni, the last row wins.
         For i = 1 To m
             If slozeni(i).vzorec = "SiO2" Then
@@ -178,21 +180,19 @@ Module vypocty
             If slozeni(i).vzorec = "B2O3" Then
                 sum1 = sum1 + slozeni(i).udaj1 * 2.95 / 43 * b1
                 sum1 = sum1 + slozeni(i).udaj1 * 1.85 / 70 * b2
-                sum2 = sum2 + slozeni(i).udaj1 / 43 * b3
-                sum2 = sum2 + slozeni(i).udaj1 / 70 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 43 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 70 * b2
                 proc = proc + slozeni(i).udaj1
                 ' The same applies to B2O3: its fixed constants replace the table row.
                 GoTo 320
             End If
-
-            If hust(i).udaj1 = 0 Or hust(i).udaj2 = 0 Then Continue For
 
             ' Every matching table row adds the share again, so a formula listed twice in the
             ' table counts twice. Formulas containing "-" are never counted, and Continue For
             ' there moves on to the next table row, not the next component.
             For j = 1 To pox
                 If slozeni(i).vzorec = hust(j).vzorec Then
-                    If slozeni(i).vzorec.Contains("-") Or hust(j).udaj1 = 0 Then Continue For
+                    If slozeni(i).vzorec.Contains("-") Or hust(j).udaj1 = 0 Or hust(j).udaj2 = 0 Then Continue For
 
                     proc = proc + slozeni(i).udaj1
                     sum1 = sum1 + slozeni(i).udaj1 * hust(j).udaj2 / hust(j).udaj1
@@ -238,17 +238,15 @@ Module vypocty
             If slozeni(i).vzorec = "B2O3" Then
                 sum1 = sum1 + slozeni(i).udaj1 * 1.61 / 43 * b1
                 sum1 = sum1 + slozeni(i).udaj1 * 1.464 / 70 * b2
-                sum2 = sum2 + slozeni(i).udaj1 / 43 * b3
-                sum2 = sum2 + slozeni(i).udaj1 / 70 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 43 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 70 * b2
                 proc = proc + slozeni(i).udaj1
                 GoTo 321
             End If
 
-            If nd(i).udaj1 = 0 Or nd(i).udaj2 = 0 Then Continue For
-
             For j = 1 To pox
                 If slozeni(i).vzorec = nd(j).vzorec Then
-                    If slozeni(i).vzorec.Contains("-") Or nd(j).udaj1 = 0 Then Continue For
+                    If slozeni(i).vzorec.Contains("-") Or nd(j).udaj1 = 0 Or nd(j).udaj2 = 0 Then Continue For
                     proc = proc + slozeni(i).udaj1
                     sum1 = sum1 + slozeni(i).udaj1 * nd(j).udaj2 / nd(j).udaj1
                     sum2 = sum2 + slozeni(i).udaj1 / nd(j).udaj1
@@ -286,17 +284,15 @@ Module vypocty
             If slozeni(i).vzorec = "B2O3" Then
                 sum1 = sum1 + slozeni(i).udaj1 * 0.0075 / 43 * b1
                 sum1 = sum1 + slozeni(i).udaj1 * 0.0067 / 70 * b2
-                sum2 = sum2 + slozeni(i).udaj1 / 43 * b3
-                sum2 = sum2 + slozeni(i).udaj1 / 70 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 43 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 70 * b2
                 proc = proc + slozeni(i).udaj1
                 GoTo 322
             End If
 
-            If disp(i).udaj1 = 0 Or disp(i).udaj2 = 0 Then Continue For
-
             For j = 1 To pox
                 If slozeni(i).vzorec = disp(j).vzorec Then
-                    If slozeni(i).vzorec.Contains("-") Or disp(j).udaj1 = 0 Then Continue For
+                    If slozeni(i).vzorec.Contains("-") Or disp(j).udaj1 = 0 Or disp(j).udaj2 = 0 Then Continue For
                     proc = proc + slozeni(i).udaj1
                     sum1 = sum1 + slozeni(i).udaj1 * disp(j).udaj2 / disp(j).udaj1
                     sum2 = sum2 + slozeni(i).udaj1 / disp(j).udaj1
@@ -333,17 +329,15 @@ Module vypocty
             If slozeni(i).vzorec = "B2O3" Then
                 sum1 = sum1 + slozeni(i).udaj1 * 81.3 / 43 * b1
                 sum1 = sum1 + slozeni(i).udaj1 * 69.3 / 70 * b2
-                sum2 = sum2 + slozeni(i).udaj1 / 43 * b3
-                sum2 = sum2 + slozeni(i).udaj1 / 70 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 43 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 70 * b2
                 proc = proc + slozeni(i).udaj1
                 GoTo 323
             End If
 
-            If abbe(i).udaj1 = 0 Or abbe(i).udaj2 = 0 Then Continue For
-
             For j = 1 To pox
                 If slozeni(i).vzorec = abbe(j).vzorec Then
-                    If slozeni(i).vzorec.Contains("-") Or abbe(j).udaj1 = 0 Then Continue For
+                    If slozeni(i).vzorec.Contains("-") Or abbe(j).udaj1 = 0 Or abbe(j).udaj2 = 0 Then Continue For
                     proc = proc + slozeni(i).udaj1
                     sum1 = sum1 + slozeni(i).udaj1 * abbe(j).udaj2 / abbe(j).udaj1
                     sum2 = sum2 + slozeni(i).udaj1 / abbe(j).udaj1
@@ -380,17 +374,15 @@ Module vypocty
             If slozeni(i).vzorec = "B2O3" Then
                 sum1 = sum1 + slozeni(i).udaj1 * 2.1 / 43 * b1
                 sum1 = sum1 + slozeni(i).udaj1 * 2.06 / 70 * b2
-                sum2 = sum2 + slozeni(i).udaj1 / 43 * b3
-                sum2 = sum2 + slozeni(i).udaj1 / 70 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 43 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 70 * b2
                 proc = proc + slozeni(i).udaj1
                 GoTo 324
             End If
 
-            If rozt(i).udaj1 = 0 Or rozt(i).udaj1 = 0 Then Continue For
-
             For j = 1 To pox
                 If slozeni(i).vzorec = rozt(j).vzorec Then
-                    If slozeni(i).vzorec.Contains("-") Or rozt(j).udaj1 = 0 Then Continue For
+                    If slozeni(i).vzorec.Contains("-") Or rozt(j).udaj1 = 0 Or rozt(j).udaj2 = 0 Then Continue For
                     proc = proc + slozeni(i).udaj1
                     sum1 = sum1 + slozeni(i).udaj1 * rozt(j).udaj2 / rozt(j).udaj1
                     sum2 = sum2 + slozeni(i).udaj1 / rozt(j).udaj1
@@ -427,18 +419,15 @@ Module vypocty
             If slozeni(i).vzorec = "B2O3" Then
                 sum1 = sum1 + slozeni(i).udaj1 * 880 / 70 * b1
                 sum1 = sum1 + slozeni(i).udaj1 * 880 / 70 * b2
-                sum2 = sum2 + slozeni(i).udaj1 / 70 * b3
                 sum2 = sum2 + slozeni(i).udaj1 / 70 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 70 * b2
                 proc = proc + slozeni(i).udaj1
                 GoTo 325
             End If
 
-
-            If cp(i).udaj1 = 0 Or cp(i).udaj2 = 0 Then Continue For
-
             For j = 1 To pox
                 If slozeni(i).vzorec = cp(j).vzorec Then
-                    If slozeni(i).vzorec.Contains("-") Or cp(j).udaj1 = 0 Then Continue For
+                    If slozeni(i).vzorec.Contains("-") Or cp(j).udaj1 = 0 Or cp(j).udaj2 = 0 Then Continue For
                     proc = proc + slozeni(i).udaj1
                     sum1 = sum1 + slozeni(i).udaj1 * cp(j).udaj2 / cp(j).udaj1
                     sum2 = sum2 + slozeni(i).udaj1 / cp(j).udaj1
@@ -477,17 +466,15 @@ Module vypocty
             If slozeni(i).vzorec = "B2O3" Then
                 sum1 = sum1 + slozeni(i).udaj1 * 1.51 / 70 * b1
                 sum1 = sum1 + slozeni(i).udaj1 * 1.51 / 70 * b2
-                sum2 = sum2 + slozeni(i).udaj1 / 70 * b3
                 sum2 = sum2 + slozeni(i).udaj1 / 70 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 70 * b2
                 proc = proc + slozeni(i).udaj1
                 GoTo 326
             End If
 
-            If tepel(i).udaj1 = 0 Or tepel(i).udaj2 = 0 Then Continue For
-
             For j = 1 To pox
                 If slozeni(i).vzorec = tepel(j).vzorec Then
-                    If slozeni(i).vzorec.Contains("-") Or tepel(j).udaj1 = 0 Then Continue For
+                    If slozeni(i).vzorec.Contains("-") Or tepel(j).udaj1 = 0 Or tepel(j).udaj2 = 0 Then Continue For
                     proc = proc + slozeni(i).udaj1
                     sum1 = sum1 + slozeni(i).udaj1 * tepel(j).udaj2 / tepel(j).udaj1
                     sum2 = sum2 + slozeni(i).udaj1 / tepel(j).udaj1
@@ -526,17 +513,15 @@ Module vypocty
             If slozeni(i).vzorec = "B2O3" Then
                 sum1 = sum1 + slozeni(i).udaj1 * 75 / 70 * b1
                 sum1 = sum1 + slozeni(i).udaj1 * 75 / 70 * b2
-                sum2 = sum2 + slozeni(i).udaj1 / 70 * b3
                 sum2 = sum2 + slozeni(i).udaj1 / 70 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 70 * b2
                 proc = proc + slozeni(i).udaj1
                 GoTo 327
             End If
 
-            If teplot(i).udaj1 = 0 Or teplot(i).udaj2 = 0 Then Continue For
-
             For j = 1 To pox
                 If slozeni(i).vzorec = teplot(j).vzorec Then
-                    If slozeni(i).vzorec.Contains("-") Or teplot(j).udaj1 = 0 Then Continue For
+                    If slozeni(i).vzorec.Contains("-") Or teplot(j).udaj1 = 0 Or teplot(j).udaj2 = 0 Then Continue For
                     proc = proc + slozeni(i).udaj1
                     sum1 = sum1 + slozeni(i).udaj1 * teplot(j).udaj2 / teplot(j).udaj1
                     sum2 = sum2 + slozeni(i).udaj1 / teplot(j).udaj1
@@ -571,19 +556,17 @@ Module vypocty
             End If
 
             If slozeni(i).vzorec = "B2O3" Then
-                sum1 = sum1 + slozeni(i).udaj1 * 61600 / 43 * b1
+                sum1 = sum1 + slozeni(i).udaj1 * 6160 / 43 * b1
                 sum1 = sum1 + slozeni(i).udaj1 * 6160 / 70 * b2
-                sum2 = sum2 + slozeni(i).udaj1 / 43 * b3
-                sum2 = sum2 + slozeni(i).udaj1 / 70 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 43 * b1
+                sum2 = sum2 + slozeni(i).udaj1 / 70 * b2
                 proc = proc + slozeni(i).udaj1
                 GoTo 328
             End If
 
-            If ye(i).udaj1 = 0 Or ye(i).udaj2 = 0 Then Continue For
-
             For j = 1 To pox
                 If slozeni(i).vzorec = ye(j).vzorec Then
-                    If slozeni(i).vzorec.Contains("-") Or ye(j).udaj1 = 0 Then Continue For
+                    If slozeni(i).vzorec.Contains("-") Or ye(j).udaj1 = 0 Or ye(j).udaj2 = 0 Then Continue For
                     proc = proc + slozeni(i).udaj1
                     sum1 = sum1 + slozeni(i).udaj1 * ye(j).udaj2 / ye(j).udaj1
                     sum2 = sum2 + slozeni(i).udaj1 / ye(j).udaj1

@@ -6,6 +6,7 @@ Public Class StartTests
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "texty.kme"), Path.Combine(p, "texty.kme"))
         File.WriteAllText(Path.Combine(p, "kmen.ini"), "tajne" & vbLf & p & vbLf & d & vbLf & "2" & vbLf)
         heslo = "" : dcesta = "" : jaz = 0
+        forms.Form1 = Nothing
         Dim puvodni = Environment.CurrentDirectory
         Environment.CurrentDirectory = p
         Try
