@@ -39,8 +39,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
-        davka()
-        vypocet()
+        Button1_Click(sender, e)
         vypoc()
         vlastnost()
     End Sub
