@@ -24,13 +24,7 @@ Public Class Form1
         glass.nazev = TextBox8.Text
         glass.pozn = TextBox9.Text
         pos = DataGridView1.Rows.Count
-        For i = 1 To 30
-            glass.navazka(i).vzorec = ""
-            glass.navazka(i).obsah = 0
-            If i > pos Then Continue For
-            glass.navazka(i).vzorec = DataGridView1.Item(0, i - 1).Value & ""
-            glass.navazka(i).obsah = Val(dot(DataGridView1.Item(1, i - 1).Value & ""))
-        Next
+        mrizka(DataGridView1, glass.navazka, 30)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click

@@ -283,6 +283,17 @@ Module podprogramy
         Next
         dot = text
     End Function
+    ' The rows of a two-column grid (formula, number typed with a decimal comma or point) into
+    ' pole(1 To pocet); the entries past the last row are emptied.
+    Public Sub mrizka(ByVal grid As DataGridView, ByVal pole() As oxid, ByVal pocet As Integer)
+        For k = 1 To pocet
+            pole(k).vzorec = ""
+            pole(k).obsah = 0
+            If k > grid.Rows.Count OrElse grid.Rows(k - 1).IsNewRow Then Continue For
+            pole(k).vzorec = grid.Item(0, k - 1).Value & ""
+            pole(k).obsah = Val(dot(grid.Item(1, k - 1).Value & ""))
+        Next
+    End Sub
     Public Sub cesta2()
         Dim retez As String
         Form1.OpenFileDialog1.Filter = "data (oxidy.kme)|oxidy.kme|Všechny soubory (*.*)|*.*"

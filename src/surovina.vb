@@ -30,13 +30,7 @@ Public Class surovina
         sur1(i).pozn = TextBox3.Text
         sur1(i).vlh = Val(dot(TextBox4.Text))
         sur1(i).ztr = Val(dot(TextBox5.Text))
-        For k = 1 To 100
-            sur1(i).slozeni(k).vzorec = ""
-            sur1(i).slozeni(k).obsah = 0
-            If k > DataGridView1.Rows.Count OrElse DataGridView1.Rows(k - 1).IsNewRow Then Continue For
-            sur1(i).slozeni(k).vzorec = DataGridView1.Item(0, k - 1).Value & ""
-            sur1(i).slozeni(k).obsah = Val(dot(DataGridView1.Item(1, k - 1).Value & ""))
-        Next
+        mrizka(DataGridView1, sur1(i).slozeni, 100)
         ulozdata()
         start()
         Close()
