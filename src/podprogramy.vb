@@ -486,7 +486,10 @@ Module podprogramy
                 WriteLine(22, sur1(i).slozeni(j).obsah)
             Next
         Next
-        If maz = True Then psu = psu - 1
+        If maz = True Then
+            psu = psu - 1
+            Array.Copy(sur1, imaz + 1, sur1, imaz, psu + 1 - imaz)
+        End If
         Form1.TextBox2.Text = psu
         FileClose(22)
         maz = False
@@ -508,7 +511,7 @@ Module podprogramy
             Else
                 Write(22, skl(i).nazev)
                 WriteLine(22, skl(i).pozn)
-                skl(n).nazev = skl(i).nazev
+                skl(n) = skl(i)
 
                 For j = 1 To 30
                     Write(22, skl(i).navazka(j).vzorec)

@@ -55,6 +55,12 @@ Public Class Form1Tests
         f.TextBox8.Text = "nove"
         f.Button4.PerformClick()
         Assert.Equal("nove", skl(3).nazev)
+
+        ' A glass deleted before others: the next moves up whole, note and batch, before start().
+        vymazsklo = "okenni"
+        ulozdata()
+        vymazsklo = ""
+        Assert.Equal({"olovnate", "kristal", "klejt"}, {skl(1).nazev, skl(1).pozn, skl(1).navazka(2).vzorec})
     End Sub
 
     <Fact>
@@ -87,6 +93,15 @@ Public Class Form1Tests
         Assert.Equal("vapno", sur1(2).nazev)
         Assert.Equal("CaO", sur1(2).slozeni(1).vzorec)
         Assert.Equal("magnezie", f.ListBox1.Items(6))
+
+        ' Deleted and saved again before start() reloads: the rest move up and none is lost.
+        maz = True
+        imaz = 1
+        ulozdata()
+        ulozdata()
+        Assert.Equal("vapno", sur1(1).nazev)
+        Assert.DoesNotContain("kremen", File.ReadAllText(Path.Combine(d, "suroviny.kme")))
+        Assert.Contains("magnezie", File.ReadAllText(Path.Combine(d, "suroviny.kme")))
     End Sub
 
     <Fact>
