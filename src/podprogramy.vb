@@ -152,8 +152,12 @@ Module podprogramy
     Public Sub adresar()
         cesta = My.Computer.FileSystem.CurrentDirectory
         MessageBox.Show("Vyber cestu k datům programu./Select the FOLDER with your data.", "ADRESÁŘ S DATY/DATA FOLDER.")
-        LoginForm2.FolderBrowserDialog1.ShowDialog()
-        dcesta = LoginForm2.FolderBrowserDialog1.SelectedPath
+        ' Cancelled, the data folder stays; on the first run, with none yet, it is the program folder.
+        If LoginForm2.FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            dcesta = LoginForm2.FolderBrowserDialog1.SelectedPath
+        ElseIf dcesta = "" Then
+            dcesta = cesta
+        End If
         FileOpen(4, cesta & "\kmen.ini", OpenMode.Output)
         PrintLine(4, heslo)
         PrintLine(4, cesta)
@@ -299,7 +303,7 @@ Module podprogramy
         Form1.OpenFileDialog1.Filter = "data (oxidy.kme)|oxidy.kme|Všechny soubory (*.*)|*.*"
 
         Form1.OpenFileDialog1.FileName = "oxidy.kme"
-        Form1.OpenFileDialog1.ShowDialog()
+        If Form1.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         dcesta = Form1.OpenFileDialog1.FileName
         Dim i As Integer

@@ -118,20 +118,49 @@ Public Class Form1Tests
         Assert.Equal("2", File.ReadAllLines(Path.Combine(d, "kmen.ini"))(3).Trim())
     End Sub
 
-    <Fact>
-    Public Sub DataFileTakesTheFolderOfASlashPath()
-        Dim d = pripravit()
-        Dim f = hlavni()
-        ' The dialog that cesta2 opens is closed from a timer, as a user would pick the file.
+    ' Runs dialog while a timer answers each window that it opens as a user would: with Cancel,
+    ' or, where soubor is given, with soubor typed as the file name and Open.
+    Private Sub odpovedet(ByVal dialog As Action, Optional ByVal soubor As String = Nothing)
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
-                               f.OpenFileDialog1.FileName = "/data/sklo/oxidy.kme"
-                               Application.OpenForms(Application.OpenForms.Count - 1).Close()
+                               Dim okno = Application.OpenForms(Application.OpenForms.Count - 1)
+                               If soubor Is Nothing Then
+                                   okno.DialogResult = DialogResult.Cancel
+                               Else
+                                   okno.Controls.OfType(Of ComboBox).First(Function(c) c.Text = "oxidy.kme").Text = soubor
+                                   okno.AcceptButton.PerformClick()
+                               End If
                            End Sub
         t.Start()
-        cesta2()
+        dialog()
         t.Stop()
-        Assert.Equal("/data/sklo", dcesta)
-        Assert.Equal("/data/sklo", File.ReadAllLines(Path.Combine(d, "kmen.ini"))(2))
+    End Sub
+
+    <Fact>
+    Public Sub DataFileTakesTheFolderOfThePickedFileAndStaysWhenCancelled()
+        Dim d = pripravit()
+        hlavni()
+        odpovedet(AddressOf cesta2)
+        Assert.Equal(d, dcesta)
+        Dim jinde = slozka()
+        File.Copy(Path.Combine(d, "oxidy.kme"), Path.Combine(jinde, "oxidy.kme"))
+        odpovedet(AddressOf cesta2, Path.Combine(jinde, "oxidy.kme"))
+        Assert.Equal(jinde, dcesta)
+        Assert.Equal(jinde, File.ReadAllLines(Path.Combine(d, "kmen.ini"))(2))
+    End Sub
+
+    <Fact>
+    Public Sub CancelledDataFolderOnTheFirstRunIsTheProgramFolder()
+        Dim d = pripravit()
+        dcesta = ""
+        Dim puvodni = Environment.CurrentDirectory
+        Environment.CurrentDirectory = d
+        Try
+            odpovedet(AddressOf adresar)
+        Finally
+            Environment.CurrentDirectory = puvodni
+        End Try
+        Assert.Equal(d, dcesta)
+        Assert.Equal(d, File.ReadAllLines(Path.Combine(d, "kmen.ini"))(2))
     End Sub
 End Class
