@@ -23,7 +23,8 @@ Public Class LoginForm2
     End Sub
 
     Private Sub OK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OK.Click
-        If PasswordTextBox.Text = heslo Then
+        If overit(PasswordTextBox.Text) Then
+            heslo = otisk(PasswordTextBox.Text)
             Form1.Show()
             Hide()
         Else

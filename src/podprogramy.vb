@@ -255,13 +255,13 @@ Module podprogramy
         Dim idrz, inov
         idrz = InputBox(tx(jaz, 1), tx(jaz, 2))
 
-        If heslo <> idrz Then
+        If Not overit(idrz) Then
             MsgBox(tx(jaz, 11), MsgBoxStyle.Exclamation, tx(jaz, 12))
         Else
             inov = InputBox(tx(jaz, 13), tx(jaz, 12))
             idrz = InputBox(tx(jaz, 14), tx(jaz, 15))
             If inov = idrz Then
-                heslo = inov
+                heslo = otisk(inov)
                 zapis()
 
             Else
@@ -298,6 +298,23 @@ Module podprogramy
             pole(k).obsah = Val(dot(grid.Item(1, k - 1).Value & ""))
         Next
     End Sub
+    ' The salted PBKDF2 hash of a password, "salt:hash" in Base64, as heslo and kmen.ini keep it;
+    ' sul is the salt of a stored hash, or Nothing for a new one.
+    Public Function otisk(ByVal text As String, Optional ByVal sul() As Byte = Nothing) As String
+        If sul Is Nothing Then
+            ReDim sul(15)
+            Security.Cryptography.RandomNumberGenerator.Create().GetBytes(sul)
+        End If
+        Using k As New Security.Cryptography.Rfc2898DeriveBytes(text & "", sul, 10000)
+            Return Convert.ToBase64String(sul) & ":" & Convert.ToBase64String(k.GetBytes(20))
+        End Using
+    End Function
+    ' Whether text is the password that heslo holds as its hash, or as itself in a kmen.ini
+    ' written before the hash.
+    Public Function overit(ByVal text As String) As Boolean
+        If heslo Like "*==:*=" And Len(heslo) = 53 Then Return otisk(text, Convert.FromBase64String(Split(heslo, ":")(0))) = heslo
+        Return heslo & "" = text & ""
+    End Function
     Public Sub cesta2()
         Dim retez As String
         Form1.OpenFileDialog1.Filter = "data (oxidy.kme)|oxidy.kme|Všechny soubory (*.*)|*.*"

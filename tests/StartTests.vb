@@ -30,6 +30,11 @@ Public Class StartTests
         Assert.Equal("Glass batch calculation", forms.Form1.Text)
         Assert.True(forms.Form1.RadioButton4.Checked)
         Assert.Equal("Wrong password", tx(jaz, 11))
+        ' Saved settings keep the password as its hash, which the password still opens.
+        ulozini()
+        Assert.DoesNotContain("tajne", File.ReadAllText(Path.Combine(p, "kmen.ini")))
+        Assert.True(overit("tajne"))
+        Assert.False(overit("tajn"))
         forms.Form1.Hide()
         forms.LoginForm2.Close()
     End Sub
