@@ -581,7 +581,7 @@ Module vypocty
         vlastnosti.TextBox19.Text = Format(proc * 100, "###.##")
 
         '-------------------------------------------------------------------------------------
-        'Lakovatelnost  -   lakat_a, lakat_b
+        'Viskozita (Lakatos)  -   lakat_a, lakat_b, lakat_t
         lak_aa = 0
         lak_bb = 0
         lak_tt = 0

@@ -374,7 +374,7 @@ Module podprogramy
         Dim max As Single
 
         Dim i, j, k, h As Short
-        Dim yyyy As Single
+        Dim molySiO2 As Single
         For i = 1 To 100
             slozeni(i).udaj1 = Nothing
             slozeni(i).udaj2 = Nothing
@@ -445,10 +445,10 @@ Module podprogramy
             Next
         Next
         For i = 1 To m
-            If slozeni(i).vzorec = "SiO2" Then yyyy = slozeni(i).udaj2
+            If slozeni(i).vzorec = "SiO2" Then molySiO2 = slozeni(i).udaj2
         Next
         For i = 1 To m
-            slozeni(i).udaj2 = slozeni(i).udaj2 / yyyy     'kvuli kofu 2
+            slozeni(i).udaj2 = slozeni(i).udaj2 / molySiO2     'kvuli kofu 2
         Next
         max = -101
         j = 0
